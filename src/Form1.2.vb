@@ -306,6 +306,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' The Windows message sent when a device is added to or removed from the system.
+    ''' </summary>
+    Private Const WM_DEVICECHANGE As Integer = &H219
+
+    ''' <summary>
     ''' These are the wParam codes sent with WM_DEVICECHANGE. DBT_DEVICEARRIVAL and
     ''' DBT_DEVICEREMOVECOMPLETE report a device being added or fully removed.
     ''' </summary>

@@ -49,7 +49,7 @@ Partial Public Class Form1
     ''' so Form1_Load can restore them next session. Every control must have a setting of the same
     ''' name.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         With My.Settings
             .RadioButton1 = RadioButton1.Checked
             .RadioButton2 = RadioButton2.Checked
@@ -105,7 +105,7 @@ Partial Public Class Form1
         My.Settings.RichTextBox1 = RichTextBox1.Text
 
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         With My.Settings
             ' Setting Checked to True on a radio button clears its siblings in the same container,
             ' so if two saved values in one panel are both True, the later line wins.
@@ -178,7 +178,7 @@ Partial Public Class Form1
         ' WParam carries the device-change event type. Arrival rescans the drives, and
         ' remove-complete resets the UI without checking which device left.
         Select Case m.WParam
-            Case DBT_DEVICEARRIVAL
+            Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEARRIVAL
                 ' The list is cleared first so it shows only files from drives present now. With
                 ' several cards, each card's files are appended, and the text boxes end up showing
                 ' the last drive scanned.
@@ -257,7 +257,7 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-            Case DBT_DEVICEREMOVECOMPLETE
+            Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE
                 TextBox1.Text = "Plug in USB, Restart Camera"
                 TextBox1.BackColor = Color.Crimson
                 TextBox1.ForeColor = Color.Gold
