@@ -4,11 +4,12 @@ Partial Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim drives As DriveInfo() = DriveInfo.GetDrives
+        Dim cameraFound As Boolean = False
         ' Every ready removable drive overwrites TextBox1, so with several attached the last one
-        ' listed becomes the target. With none, TextBox1 keeps its previous path and no model
-        ' prompt appears.
+        ' listed becomes the target. With none, no model prompt appears and nothing is saved.
         For Each drive As DriveInfo In drives
             If drive.IsReady And drive.DriveType = DriveType.Removable Then
+                cameraFound = True
                 ' RadioButton46 and RadioButton47 both write c1config.bin; only RadioButton48
                 ' selects c3config.bin.
                 If RadioButton46.Checked Then
@@ -183,13 +184,15 @@ Partial Public Class Form1
             RichTextBox1.AppendText("ev=3" & vbCrLf)
         End If
         ' The datetime line is always appended, so this branch runs whenever the drive loop above
-        ' did not exit.
-        If RichTextBox1.TextLength > 0 Then
+        ' found a camera and did not exit.
+        If cameraFound And RichTextBox1.TextLength > 0 Then
 
             ' Plain text keeps the key=value lines free of rich-text markup.
             RichTextBox1.SaveFile(TextBox1.Text, RichTextBoxStreamType.PlainText)
 
             MessageBox.Show("Unplug USB and restart camera." & vbCrLf & "Red led blinks for 10 seconds then camera shuts off." & vbCrLf & "Update complete.")
+        Else
+            MessageBox.Show("Plug in USB, Restart Camera")
         End If
 
     End Sub
@@ -290,7 +293,7 @@ Partial Public Class Form1
         ' process per drive.
         Dim drives As DriveInfo() = DriveInfo.GetDrives
         For Each drive As DriveInfo In drives
-            If drive.IsReady And drive.DriveType = DriveType.Removable Then
+            If drive.IsReady And drive.DriveType = DriveType.Removable And ListBox1.SelectedItem IsNot Nothing Then
                 Dim s As String = Path.Combine(drive.Name & "DCIM/100MEDIA", ListBox1.SelectedItem.ToString)
                 ' Starting a file path opens it in the program Windows associates with its type.
                 System.Diagnostics.Process.Start(s)

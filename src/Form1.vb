@@ -173,102 +173,102 @@ Partial Public Class Form1
     End Sub
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_DEVICECHANGE Then
+            ' WParam carries the device-change event type. Arrival rescans the drives, and
+            ' remove-complete resets the UI without checking which device left.
+            Select Case m.WParam
+                Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEARRIVAL
+                    ' The list is cleared first so it shows only files from drives present now. With
+                    ' several cards, each card's files are appended, and the text boxes end up showing
+                    ' the last drive scanned.
+                    ListBox1.Items.Clear()
+                    Dim drives() As System.IO.DriveInfo
+                    drives = System.IO.DriveInfo.GetDrives()
 
+                    For Each drive As System.IO.DriveInfo In drives
+                        Dim filex As String
+                        Dim GB As Double
+                        Dim MB As Double
+                        Dim FreeGB As Double
+                        Dim FreeMB As Double
+                        Dim LowMB As Double
+                        ' Only ready drives are read, because TotalSize and AvailableFreeSpace throw
+                        ' IOException on a drive that isn't ready.
+                        If drive.IsReady = True And drive.DriveType = System.IO.DriveType.Removable Then
+                            ' drive.Name ends in a backslash, such as "E:\", giving
+                            ' "E:\DCIM/100MEDIA", which Windows accepts. Creating the folder keeps
+                            ' GetFiles from throwing DirectoryNotFoundException, so every ready
+                            ' removable drive gets it.
+                            If Not System.IO.Directory.Exists(drive.Name & "DCIM/100MEDIA") Then
+                                System.IO.Directory.CreateDirectory(drive.Name & "DCIM/100MEDIA")
+                            End If
+                            ' Only top-level files are listed, and only their names are shown.
+                            Dim files() As String = System.IO.Directory.GetFiles(drive.Name & "DCIM/100MEDIA")
+                            For Each filex In files
+                                ListBox1.Items.Add(System.IO.Path.GetFileName(filex))
+                            Next
+                            If RadioButton46.Checked = True Or RadioButton47.Checked = True Or RadioButton48.Checked = True Then
+                                TabControl1.Visible = True
+                            Else
+                                TabControl1.Visible = False
+                            End If
+                            TextBox1.Text = drive.Name
+                            TextBox1.BackColor = Color.LimeGreen
+                            TextBox1.ForeColor = Color.Black
+                            Button1.Visible = True
+                            Button2.Visible = True
+                            RadioButton46.Visible = True
+                            RadioButton47.Visible = True
+                            RadioButton48.Visible = True
+                            PictureBox1.Image = My.Resources.Norredex1
+
+                            ' 1073741824 is 1024^3 bytes. For example, 32,010,928,128 bytes /
+                            ' 1,073,741,824 = 29.8125, shown as "29.81 GB".
+                            If drive.TotalSize >= 1073741824 Then
+                                GB = ((drive.TotalSize / 1024) / 1024) / 1024
+                                TextBox2.Text = "Total Size " & FormatNumber(GB, 2) & " GB"
+                            ElseIf drive.TotalSize <= 1073741823 Then
+                                MB = (drive.TotalSize / 1024) / 1024
+                                TextBox2.Text = "Total Size " & FormatNumber(MB, 2) & " MB"
+                            End If
+
+                            ' The low-space test must stay ahead of the under-1-GiB test, because
+                            ' every value it matches also matches that one.
+                            If drive.AvailableFreeSpace >= 1073741824 Then
+                                FreeGB = ((drive.AvailableFreeSpace / 1024) / 1024) / 1024
+                                TextBox4.Text = "Free Space " & FormatNumber(FreeGB, 2) & " GB"
+                                TextBox4.BackColor = Color.Black
+                            ElseIf drive.AvailableFreeSpace <= 41943040 Then '1MB 1048576 X 40 = 41943040
+                                ' For example, 20,971,520 bytes is 20 MiB, which is at or under 40 MiB
+                                ' and takes this branch.
+                                LowMB = (drive.AvailableFreeSpace / 1024) / 1024
+                                TextBox4.BackColor = Color.Red
+                                TextBox4.Text = ">>LOW SPACE<<"
+                                ' Hiding Button1 stops the user going on until space is freed and the
+                                ' card is inserted again.
+                                Button1.Visible = False
+                                MessageBox.Show("SD card must have atleast 40MB of free space" & vbCrLf & "Please free up space and try again")
+                            ElseIf drive.AvailableFreeSpace <= 1073741823 Then
+                                ' Values between 40 MiB and 1 GiB land here. For example, 104,857,600
+                                ' bytes shows as "100.00 MB".
+                                FreeMB = (drive.AvailableFreeSpace / 1024) / 1024
+                                TextBox4.Text = "Free Space " & FormatNumber(FreeMB, 2) & " MB"
+                                TextBox4.BackColor = Color.Black
+                            End If
+                        End If
+                    Next
+                Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE
+                    TextBox1.Text = "Plug in USB, Restart Camera"
+                    TextBox1.BackColor = Color.Crimson
+                    TextBox1.ForeColor = Color.Gold
+                    TabControl1.Visible = False
+                    Button1.Visible = False
+                    Button2.Visible = False
+                    RadioButton46.Visible = False
+                    RadioButton47.Visible = False
+                    RadioButton48.Visible = False
+                    PictureBox1.Image = My.Resources.Norredex01
+            End Select
         End If
-        ' WParam carries the device-change event type. Arrival rescans the drives, and
-        ' remove-complete resets the UI without checking which device left.
-        Select Case m.WParam
-            Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEARRIVAL
-                ' The list is cleared first so it shows only files from drives present now. With
-                ' several cards, each card's files are appended, and the text boxes end up showing
-                ' the last drive scanned.
-                ListBox1.Items.Clear()
-                Dim drives() As System.IO.DriveInfo
-                drives = System.IO.DriveInfo.GetDrives()
-
-                For Each drive As System.IO.DriveInfo In drives
-                    Dim filex As String
-                    Dim GB As Double
-                    Dim MB As Double
-                    Dim FreeGB As Double
-                    Dim FreeMB As Double
-                    Dim LowMB As Double
-                    ' Only ready drives are read, because TotalSize and AvailableFreeSpace throw
-                    ' IOException on a drive that isn't ready.
-                    If drive.IsReady = True And drive.DriveType = System.IO.DriveType.Removable Then
-                        ' drive.Name ends in a backslash, such as "E:\", giving
-                        ' "E:\DCIM/100MEDIA", which Windows accepts. Creating the folder keeps
-                        ' GetFiles from throwing DirectoryNotFoundException, so every ready
-                        ' removable drive gets it.
-                        If Not System.IO.Directory.Exists(drive.Name & "DCIM/100MEDIA") Then
-                            System.IO.Directory.CreateDirectory(drive.Name & "DCIM/100MEDIA")
-                        End If
-                        ' Only top-level files are listed, and only their names are shown.
-                        Dim files() As String = System.IO.Directory.GetFiles(drive.Name & "DCIM/100MEDIA")
-                        For Each filex In files
-                            ListBox1.Items.Add(System.IO.Path.GetFileName(filex))
-                        Next
-                        If RadioButton46.Checked = True Or RadioButton47.Checked = True Or RadioButton48.Checked = True Then
-                            TabControl1.Visible = True
-                        Else
-                            TabControl1.Visible = False
-                        End If
-                        TextBox1.Text = drive.Name
-                        TextBox1.BackColor = Color.LimeGreen
-                        TextBox1.ForeColor = Color.Black
-                        Button1.Visible = True
-                        Button2.Visible = True
-                        RadioButton46.Visible = True
-                        RadioButton47.Visible = True
-                        RadioButton48.Visible = True
-                        PictureBox1.Image = My.Resources.Norredex1
-
-                        ' 1073741824 is 1024^3 bytes. For example, 32,010,928,128 bytes /
-                        ' 1,073,741,824 = 29.8125, shown as "29.81 GB".
-                        If drive.TotalSize >= 1073741824 Then
-                            GB = ((drive.TotalSize / 1024) / 1024) / 1024
-                            TextBox2.Text = "Total Size " & FormatNumber(GB, 2) & " GB"
-                        ElseIf drive.TotalSize <= 1073741823 Then
-                            MB = (drive.TotalSize / 1024) / 1024
-                            TextBox2.Text = "Total Size " & FormatNumber(MB, 2) & " MB"
-                        End If
-
-                        ' The low-space test must stay ahead of the under-1-GiB test, because
-                        ' every value it matches also matches that one.
-                        If drive.AvailableFreeSpace >= 1073741824 Then
-                            FreeGB = ((drive.AvailableFreeSpace / 1024) / 1024) / 1024
-                            TextBox4.Text = "Free Space " & FormatNumber(FreeGB, 2) & " GB"
-                        ElseIf drive.AvailableFreeSpace <= 41943040 Then '1MB 1048576 X 40 = 41943040
-                            ' For example, 20,971,520 bytes is 20 MiB, which is at or under 40 MiB
-                            ' and takes this branch.
-                            LowMB = (drive.AvailableFreeSpace / 1024) / 1024
-                            TextBox4.BackColor = Color.Red
-                            TextBox4.Text = ">>LOW SPACE<<"
-                            ' Hiding Button1 stops the user going on until space is freed and the
-                            ' card is inserted again.
-                            Button1.Visible = False
-                            MessageBox.Show("SD card must have atleast 40MB of free space" & vbCrLf & "Please free up space and try again")
-                        ElseIf drive.AvailableFreeSpace <= 1073741823 Then
-                            ' Values between 40 MiB and 1 GiB land here. For example, 104,857,600
-                            ' bytes shows as "100.00 MB".
-                            FreeMB = (drive.AvailableFreeSpace / 1024) / 1024
-                            TextBox4.Text = "Free Space " & FormatNumber(FreeMB, 2) & " MB"
-                            TextBox4.BackColor = Color.Black
-                        End If
-                    End If
-                Next
-            Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE
-                TextBox1.Text = "Plug in USB, Restart Camera"
-                TextBox1.BackColor = Color.Crimson
-                TextBox1.ForeColor = Color.Gold
-                TabControl1.Visible = False
-                Button1.Visible = False
-                Button2.Visible = False
-                RadioButton46.Visible = False
-                RadioButton47.Visible = False
-                RadioButton48.Visible = False
-                PictureBox1.Image = My.Resources.Norredex01
-        End Select
         ' Every message, handled or not, still goes to the base WndProc. Without this call the
         ' form would stop painting and responding.
         MyBase.WndProc(m)

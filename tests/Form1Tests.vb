@@ -56,9 +56,9 @@ Public Class Form1Tests
         Return form
     End Function
 
-    ''' <summary>Hands WM_DEVICECHANGE with the event code to the form's WndProc, as Windows does.</summary>
-    Private Shared Sub DeviceChange(form As Form1, code As Form1.WM_DEVICECHANGE_WPPARAMS)
-        Dim change = Message.Create(form.Handle, &H219, New IntPtr(code), IntPtr.Zero)
+    ''' <summary>Hands WM_DEVICECHANGE (or another message) with the event code to the form's WndProc, as Windows does.</summary>
+    Private Shared Sub DeviceChange(form As Form1, code As Form1.WM_DEVICECHANGE_WPPARAMS, Optional msg As Integer = &H219)
+        Dim change = Message.Create(form.Handle, msg, New IntPtr(code), IntPtr.Zero)
         GetType(Form1).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {change})
     End Sub
 
@@ -72,16 +72,17 @@ Public Class Form1Tests
         Assert.NotNull(form.PictureBox1.Image)
     End Sub
 
-    ''' <summary>Writes the configuration to a file at TextBox1's path and returns its lines.</summary>
+    ''' <summary>
+    ''' Clicks Write with a stale path in TextBox1 and no removable drive: the one notice is answered,
+    ''' nothing is saved there, and the configuration's lines are returned.
+    ''' </summary>
     Private Shared Function Write(form As Form1) As String()
         Dim target = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & "c1config.bin")
         form.TextBox1.Text = target
         form.Button1.Visible = True
         Assert.Equal(1, Answer("OK", AddressOf form.Button1.PerformClick))
-        Dim written = File.ReadAllLines(target)
-        File.Delete(target)
-        Assert.Equal(form.RichTextBox1.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries), written)
-        Return written
+        Assert.False(File.Exists(target))
+        Return form.RichTextBox1.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     <Fact>
@@ -108,7 +109,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job03_RemovalRestoresThePlugInState()
+    Public Sub Job03_RemovalRestoresThePlugInStateAndNoOtherMessageDoes()
         Dim form = Open()
         form.TextBox1.Text = "E:\"
         form.TextBox1.BackColor = Color.LimeGreen
@@ -117,6 +118,8 @@ Public Class Form1Tests
             shown.Visible = True
         Next
         form.PictureBox1.Image = Nothing
+        DeviceChange(form, Form1.WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE, 0)
+        Assert.Equal("E:\", form.TextBox1.Text)
         DeviceChange(form, Form1.WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE)
         AssertPlugInState(form)
     End Sub
@@ -129,7 +132,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job05_WriteSavesTheDefaultConfigurationAsPlainText()
+    Public Sub Job05_WriteBuildsTheDefaultConfigurationAndSavesNothingWithoutACamera()
         Dim form = Open()
         Dim lines = Write(form)
         Dim clock = Date.ParseExact(lines(0), "'datetime='yyyy:MM:dd HH:mm:ss", Nothing)
