@@ -202,7 +202,7 @@ Partial Public Class Form1
     ''' RadioButton8 (datestamp=on) is checked. Disabling it also clears the text, so videostamp is
     ''' then written blank.
     ''' </summary>
-    Private Sub RadioButton9_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
+    Private Sub RadioButton7_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged
         If RadioButton8.Checked = True Then
             TextBox3.Enabled = True
             Label15.Text = "Add Date Stamp Logo Below"
