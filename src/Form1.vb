@@ -185,7 +185,7 @@ Partial Public Class Form1
                     drives = System.IO.DriveInfo.GetDrives()
 
                     For Each drive As System.IO.DriveInfo In drives
-                        Dim filex As String
+                        Dim filePath As String
                         Dim GB As Double
                         Dim MB As Double
                         Dim FreeGB As Double
@@ -203,8 +203,8 @@ Partial Public Class Form1
                             End If
                             ' Only top-level files are listed, and only their names are shown.
                             Dim files() As String = System.IO.Directory.GetFiles(drive.Name & "DCIM/100MEDIA")
-                            For Each filex In files
-                                ListBox1.Items.Add(System.IO.Path.GetFileName(filex))
+                            For Each filePath In files
+                                ListBox1.Items.Add(System.IO.Path.GetFileName(filePath))
                             Next
                             If RadioButton46.Checked = True Or RadioButton47.Checked = True Or RadioButton48.Checked = True Then
                                 TabControl1.Visible = True
