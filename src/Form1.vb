@@ -190,7 +190,6 @@ Partial Public Class Form1
                         Dim MB As Double
                         Dim FreeGB As Double
                         Dim FreeMB As Double
-                        Dim LowMB As Double
                         ' Only ready drives are read, because TotalSize and AvailableFreeSpace throw
                         ' IOException on a drive that isn't ready.
                         If drive.IsReady = True And drive.DriveType = System.IO.DriveType.Removable Then
@@ -240,7 +239,6 @@ Partial Public Class Form1
                             ElseIf drive.AvailableFreeSpace <= 41943040 Then '1MB 1048576 X 40 = 41943040
                                 ' For example, 20,971,520 bytes is 20 MiB, which is at or under 40 MiB
                                 ' and takes this branch.
-                                LowMB = (drive.AvailableFreeSpace / 1024) / 1024
                                 TextBox4.BackColor = Color.Red
                                 TextBox4.Text = ">>LOW SPACE<<"
                                 ' Hiding Button1 stops the user going on until space is freed and the
