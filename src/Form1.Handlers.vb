@@ -294,9 +294,9 @@ Partial Public Class Form1
         Dim drives As DriveInfo() = DriveInfo.GetDrives
         For Each drive As DriveInfo In drives
             If drive.IsReady And drive.DriveType = DriveType.Removable And ListBox1.SelectedItem IsNot Nothing Then
-                Dim s As String = Path.Combine(drive.Name & "DCIM/100MEDIA", ListBox1.SelectedItem.ToString)
+                Dim recordingPath As String = Path.Combine(drive.Name & "DCIM/100MEDIA", ListBox1.SelectedItem.ToString)
                 ' Starting a file path opens it in the program Windows associates with its type.
-                System.Diagnostics.Process.Start(s)
+                System.Diagnostics.Process.Start(recordingPath)
             End If
         Next
     End Sub
