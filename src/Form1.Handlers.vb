@@ -19,7 +19,7 @@ Partial Public Class Form1
                 ElseIf RadioButton48.Checked Then
                     TextBox1.Text = drive.Name & "c3config.bin"
                 Else
-                    MessageBox.Show("Please select your camera model" & vbCrLf & "Norredex C1" & vbCrLf & "Norredex C2" & vbCr & vbLf & "Norredex C3")
+                    MessageBox.Show("Please select your camera model" & vbCrLf & "Norredex C1" & vbCrLf & "Norredex C2" & vbCrLf & "Norredex C3")
                     Exit Sub
                 End If
 
